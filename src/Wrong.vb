@@ -1,0 +1,5 @@
+''' <summary>
+''' Form1 creates one as Incorrect and calls nothing on it.
+''' </summary>
+Public Class Wrong
+End Class
