@@ -3166,7 +3166,7 @@ Public Class Form1
     ''' End stops the process at once. FormClosing and FormClosed do not run, and forms are not
     ''' disposed in the usual way.
     ''' </summary>
-    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click, ExitToolStripMenuItem1.Click
 
         End
 

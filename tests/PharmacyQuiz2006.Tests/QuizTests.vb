@@ -166,8 +166,22 @@ Public Class QuizTests
         End Using
     End Sub
 
+    <Fact()> _
+    Public Sub TrayDoubleClickDrawsABrandQuestionAndKeepsTheScore()
+        Using quiz As Form1 = Start()
+            quiz.ByScientificNamesToolStripMenuItem.PerformClick()
+            Answer(quiz, False)
+            GetType(NotifyIcon).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(quiz.NotifyIcon1, New Object() {EventArgs.Empty})
+            Assert.Equal(1, Current(quiz).Language)
+            Assert.Equal(BrandPrompt, quiz.ToolStripStatusLabel2.Text)
+            Assert.Matches(BrandMark, quiz.Label6.Text)
+            Assert.Equal("0% = 0 of 1", quiz.ToolStripStatusLabel1.Text)
+        End Using
+    End Sub
+
     <Theory()> _
     <InlineData("menu")> _
+    <InlineData("tray")> _
     Public Sub ExitEndsTheProgram(ByVal item As String)
         Dim child As Process = Process.Start(New ProcessStartInfo("mono", """" & New Uri(GetType(ExitHost).Assembly.CodeBase).LocalPath & """ " & item) With {.UseShellExecute = False})
         Dim ended As Boolean = child.WaitForExit(60000)
