@@ -1,6 +1,3 @@
-Imports System.Collections.Generic
-Imports System.Text.RegularExpressions
-
 ''' <summary>
 ''' Drives Form1 as the program makes it: shown, so that its Load draws the first question, and
 ''' used through its buttons and menu items. A WinForms timer answers each dialog that opens.
