@@ -3168,6 +3168,7 @@ Public Class Form1
     ''' </summary>
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click, ExitToolStripMenuItem1.Click
 
+        NotifyIcon1.Visible = False
         End
 
     End Sub
