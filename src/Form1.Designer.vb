@@ -6,6 +6,7 @@ Partial Class Form1
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         If disposing AndAlso components IsNot Nothing Then
+            NotifyIcon1.Dispose()
             components.Dispose()
         End If
         MyBase.Dispose(disposing)

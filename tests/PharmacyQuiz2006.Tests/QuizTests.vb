@@ -176,6 +176,13 @@ Public Class QuizTests
         End Using
     End Sub
 
+    <Fact()> _
+    Public Sub ClosingTheWindowReleasesTheTrayIcon()
+        Dim quiz As Form1 = Start()
+        quiz.Close()
+        Assert.Null(quiz.NotifyIcon1.Icon)
+    End Sub
+
     <Theory()> _
     <InlineData("menu")> _
     <InlineData("tray")> _
