@@ -4,7 +4,7 @@ Public Class Form1
     ''' question (Result), and the mode (Language). Each RePrompt overwrites all of it before the
     ''' user can answer.
     ''' </summary>
-    Dim Simulcast As New Relay
+    Dim CurrentQuestion As New Relay
     Dim Incorrect As New Wrong
     ''' <summary>
     ''' a counts scored answer clicks, correct or not, since the last reset. It is the divisor in
@@ -18,7 +18,7 @@ Public Class Form1
     Dim c As Integer = 0
 
     ''' <summary>
-    ''' Mode codes compared against Simulcast.Language. They only need to be distinct: Brand 1,
+    ''' Mode codes compared against CurrentQuestion.Language. They only need to be distinct: Brand 1,
     ''' Generic 2, DrugClass 3, Treatment 4, Abbreviations 5, Stems 6. They are plain fields rather
     ''' than constants, so assigning one of them would break the dispatch in every handler.
     ''' </summary>
@@ -33,7 +33,7 @@ Public Class Form1
     ''' <summary>
     ''' Brand mode. The question is a brand name from WordArray, and the five choices are generic
     ''' names from DictionaryArray at the same indexes. Both tables are rebuilt on every call, and
-    ''' all of Simulcast is overwritten. The brand list is repeated in the generic, drug class and
+    ''' all of CurrentQuestion is overwritten. The brand list is repeated in the generic, drug class and
     ''' treatment modes, and index i must name the same drug in every copy.
     ''' </summary>
     Private Function RePromptBrand()
@@ -437,23 +437,23 @@ Public Class Form1
 
         ' The five choices are drawn independently, so two of them can land on the same index.
         ' Different indexes can also hold identical text, such as Levothyroxine at 91, 92 and 155.
-        ' The labels then repeat, and only the button that matches Simulcast.Result is scored
+        ' The labels then repeat, and only the button that matches CurrentQuestion.Result is scored
         ' correct, even if another label reads the same.
-        Simulcast.Answer1 = RandomBrandMeaning()
-        Simulcast.Answer2 = RandomBrandMeaning()
-        Simulcast.Answer3 = RandomBrandMeaning()
-        Simulcast.Answer4 = RandomBrandMeaning()
-        Simulcast.Answer5 = RandomBrandMeaning()
+        CurrentQuestion.Answer1 = RandomBrandMeaning()
+        CurrentQuestion.Answer2 = RandomBrandMeaning()
+        CurrentQuestion.Answer3 = RandomBrandMeaning()
+        CurrentQuestion.Answer4 = RandomBrandMeaning()
+        CurrentQuestion.Answer5 = RandomBrandMeaning()
         ' Language records which table pair is active. Every later answer click, Skip and New
         ' reads it to draw the next question in the same mode. It must be set here, after the
         ' draws, so the handlers dispatch back to this method.
-        Simulcast.Language = Brand
+        CurrentQuestion.Language = Brand
 
-        Label1.Text = DictionaryArray(Simulcast.Answer1)
-        Label2.Text = DictionaryArray(Simulcast.Answer2)
-        Label3.Text = DictionaryArray(Simulcast.Answer3)
-        Label4.Text = DictionaryArray(Simulcast.Answer4)
-        Label5.Text = DictionaryArray(Simulcast.Answer5)
+        Label1.Text = DictionaryArray(CurrentQuestion.Answer1)
+        Label2.Text = DictionaryArray(CurrentQuestion.Answer2)
+        Label3.Text = DictionaryArray(CurrentQuestion.Answer3)
+        Label4.Text = DictionaryArray(CurrentQuestion.Answer4)
+        Label5.Text = DictionaryArray(CurrentQuestion.Answer5)
         ' The prompt is rewritten with each new question, replacing the "Correct!" text left by an
         ' answer handler.
         ToolStripStatusLabel2.Text = "Which generic correlates to this brand?"
@@ -470,38 +470,38 @@ Public Class Form1
         ' question and its correct choice share that index. So the choice label at the same
         ' position (Result 0 is Label1 and Button1, up to 4 is Label5 and Button5) is the one the
         ' click handlers score as correct.
-        Simulcast.Result = RandomWord()
+        CurrentQuestion.Result = RandomWord()
 
 
         ' Exactly one of these five tests matches, because Result is always 0 to 4 and
         ' QuestionArray(i) holds i. The five Ifs therefore set Label6.Text exactly once.
-        If QuestionArray(0) = Simulcast.Result Then
+        If QuestionArray(0) = CurrentQuestion.Result Then
 
-            Label6.Text = WordArray(Simulcast.Answer1)
-
-        End If
-
-        If QuestionArray(1) = Simulcast.Result Then
-
-            Label6.Text = WordArray(Simulcast.Answer2)
+            Label6.Text = WordArray(CurrentQuestion.Answer1)
 
         End If
 
-        If QuestionArray(2) = Simulcast.Result Then
+        If QuestionArray(1) = CurrentQuestion.Result Then
 
-            Label6.Text = WordArray(Simulcast.Answer3)
-
-        End If
-
-        If QuestionArray(3) = Simulcast.Result Then
-
-            Label6.Text = WordArray(Simulcast.Answer4)
+            Label6.Text = WordArray(CurrentQuestion.Answer2)
 
         End If
 
-        If QuestionArray(4) = Simulcast.Result Then
+        If QuestionArray(2) = CurrentQuestion.Result Then
 
-            Label6.Text = WordArray(Simulcast.Answer5)
+            Label6.Text = WordArray(CurrentQuestion.Answer3)
+
+        End If
+
+        If QuestionArray(3) = CurrentQuestion.Result Then
+
+            Label6.Text = WordArray(CurrentQuestion.Answer4)
+
+        End If
+
+        If QuestionArray(4) = CurrentQuestion.Result Then
+
+            Label6.Text = WordArray(CurrentQuestion.Answer5)
 
         End If
 
@@ -922,18 +922,18 @@ Public Class Form1
         DictionaryArray(192) = "Zyrtec ®"
         DictionaryArray(193) = "Zyrtec ® Syrup"
 
-        Simulcast.Answer1 = RandomGenericMeaning()
-        Simulcast.Answer2 = RandomGenericMeaning()
-        Simulcast.Answer3 = RandomGenericMeaning()
-        Simulcast.Answer4 = RandomGenericMeaning()
-        Simulcast.Answer5 = RandomGenericMeaning()
-        Simulcast.Language = Generic
+        CurrentQuestion.Answer1 = RandomGenericMeaning()
+        CurrentQuestion.Answer2 = RandomGenericMeaning()
+        CurrentQuestion.Answer3 = RandomGenericMeaning()
+        CurrentQuestion.Answer4 = RandomGenericMeaning()
+        CurrentQuestion.Answer5 = RandomGenericMeaning()
+        CurrentQuestion.Language = Generic
 
-        Label1.Text = DictionaryArray(Simulcast.Answer1)
-        Label2.Text = DictionaryArray(Simulcast.Answer2)
-        Label3.Text = DictionaryArray(Simulcast.Answer3)
-        Label4.Text = DictionaryArray(Simulcast.Answer4)
-        Label5.Text = DictionaryArray(Simulcast.Answer5)
+        Label1.Text = DictionaryArray(CurrentQuestion.Answer1)
+        Label2.Text = DictionaryArray(CurrentQuestion.Answer2)
+        Label3.Text = DictionaryArray(CurrentQuestion.Answer3)
+        Label4.Text = DictionaryArray(CurrentQuestion.Answer4)
+        Label5.Text = DictionaryArray(CurrentQuestion.Answer5)
         ToolStripStatusLabel2.Text = "Which brand correlates to this generic?"
 
         Dim QuestionArray(4) As Integer
@@ -944,36 +944,36 @@ Public Class Form1
         QuestionArray(4) = 4
         ' Result selects which drawn generic is shown. The matching button position holds that
         ' generic's brand.
-        Simulcast.Result = RandomWord()
+        CurrentQuestion.Result = RandomWord()
 
 
-        If QuestionArray(0) = Simulcast.Result Then
+        If QuestionArray(0) = CurrentQuestion.Result Then
 
-            Label6.Text = WordArray(Simulcast.Answer1)
-
-        End If
-
-        If QuestionArray(1) = Simulcast.Result Then
-
-            Label6.Text = WordArray(Simulcast.Answer2)
+            Label6.Text = WordArray(CurrentQuestion.Answer1)
 
         End If
 
-        If QuestionArray(2) = Simulcast.Result Then
+        If QuestionArray(1) = CurrentQuestion.Result Then
 
-            Label6.Text = WordArray(Simulcast.Answer3)
-
-        End If
-
-        If QuestionArray(3) = Simulcast.Result Then
-
-            Label6.Text = WordArray(Simulcast.Answer4)
+            Label6.Text = WordArray(CurrentQuestion.Answer2)
 
         End If
 
-        If QuestionArray(4) = Simulcast.Result Then
+        If QuestionArray(2) = CurrentQuestion.Result Then
 
-            Label6.Text = WordArray(Simulcast.Answer5)
+            Label6.Text = WordArray(CurrentQuestion.Answer3)
+
+        End If
+
+        If QuestionArray(3) = CurrentQuestion.Result Then
+
+            Label6.Text = WordArray(CurrentQuestion.Answer4)
+
+        End If
+
+        If QuestionArray(4) = CurrentQuestion.Result Then
+
+            Label6.Text = WordArray(CurrentQuestion.Answer5)
 
         End If
 
@@ -1386,20 +1386,20 @@ Public Class Form1
         DictionaryArray(192) = "antihistamine"
         DictionaryArray(193) = "antihistamine"
 
-        Simulcast.Answer1 = RandomDrugClassMeaning()
-        Simulcast.Answer2 = RandomDrugClassMeaning()
-        Simulcast.Answer3 = RandomDrugClassMeaning()
-        Simulcast.Answer4 = RandomDrugClassMeaning()
-        Simulcast.Answer5 = RandomDrugClassMeaning()
+        CurrentQuestion.Answer1 = RandomDrugClassMeaning()
+        CurrentQuestion.Answer2 = RandomDrugClassMeaning()
+        CurrentQuestion.Answer3 = RandomDrugClassMeaning()
+        CurrentQuestion.Answer4 = RandomDrugClassMeaning()
+        CurrentQuestion.Answer5 = RandomDrugClassMeaning()
         ' Language must be DrugClass, so the answer handlers, Skip and New redraw from these class
         ' tables.
-        Simulcast.Language = DrugClass
+        CurrentQuestion.Language = DrugClass
 
-        Label1.Text = DictionaryArray(Simulcast.Answer1)
-        Label2.Text = DictionaryArray(Simulcast.Answer2)
-        Label3.Text = DictionaryArray(Simulcast.Answer3)
-        Label4.Text = DictionaryArray(Simulcast.Answer4)
-        Label5.Text = DictionaryArray(Simulcast.Answer5)
+        Label1.Text = DictionaryArray(CurrentQuestion.Answer1)
+        Label2.Text = DictionaryArray(CurrentQuestion.Answer2)
+        Label3.Text = DictionaryArray(CurrentQuestion.Answer3)
+        Label4.Text = DictionaryArray(CurrentQuestion.Answer4)
+        Label5.Text = DictionaryArray(CurrentQuestion.Answer5)
         ToolStripStatusLabel2.Text = "Which class correlates to this drug?"
 
         Dim QuestionArray(4) As Integer
@@ -1408,36 +1408,36 @@ Public Class Form1
         QuestionArray(2) = 2
         QuestionArray(3) = 3
         QuestionArray(4) = 4
-        Simulcast.Result = RandomWord()
+        CurrentQuestion.Result = RandomWord()
 
 
-        If QuestionArray(0) = Simulcast.Result Then
+        If QuestionArray(0) = CurrentQuestion.Result Then
 
-            Label6.Text = WordArray(Simulcast.Answer1)
-
-        End If
-
-        If QuestionArray(1) = Simulcast.Result Then
-
-            Label6.Text = WordArray(Simulcast.Answer2)
+            Label6.Text = WordArray(CurrentQuestion.Answer1)
 
         End If
 
-        If QuestionArray(2) = Simulcast.Result Then
+        If QuestionArray(1) = CurrentQuestion.Result Then
 
-            Label6.Text = WordArray(Simulcast.Answer3)
-
-        End If
-
-        If QuestionArray(3) = Simulcast.Result Then
-
-            Label6.Text = WordArray(Simulcast.Answer4)
+            Label6.Text = WordArray(CurrentQuestion.Answer2)
 
         End If
 
-        If QuestionArray(4) = Simulcast.Result Then
+        If QuestionArray(2) = CurrentQuestion.Result Then
 
-            Label6.Text = WordArray(Simulcast.Answer5)
+            Label6.Text = WordArray(CurrentQuestion.Answer3)
+
+        End If
+
+        If QuestionArray(3) = CurrentQuestion.Result Then
+
+            Label6.Text = WordArray(CurrentQuestion.Answer4)
+
+        End If
+
+        If QuestionArray(4) = CurrentQuestion.Result Then
+
+            Label6.Text = WordArray(CurrentQuestion.Answer5)
 
         End If
 
@@ -1847,18 +1847,18 @@ Public Class Form1
         DictionaryArray(192) = "allergic symptoms"
         DictionaryArray(193) = "allergic symptoms"
 
-        Simulcast.Answer1 = RandomTreatmentMeaning()
-        Simulcast.Answer2 = RandomTreatmentMeaning()
-        Simulcast.Answer3 = RandomTreatmentMeaning()
-        Simulcast.Answer4 = RandomTreatmentMeaning()
-        Simulcast.Answer5 = RandomTreatmentMeaning()
-        Simulcast.Language = Treatment
+        CurrentQuestion.Answer1 = RandomTreatmentMeaning()
+        CurrentQuestion.Answer2 = RandomTreatmentMeaning()
+        CurrentQuestion.Answer3 = RandomTreatmentMeaning()
+        CurrentQuestion.Answer4 = RandomTreatmentMeaning()
+        CurrentQuestion.Answer5 = RandomTreatmentMeaning()
+        CurrentQuestion.Language = Treatment
 
-        Label1.Text = DictionaryArray(Simulcast.Answer1)
-        Label2.Text = DictionaryArray(Simulcast.Answer2)
-        Label3.Text = DictionaryArray(Simulcast.Answer3)
-        Label4.Text = DictionaryArray(Simulcast.Answer4)
-        Label5.Text = DictionaryArray(Simulcast.Answer5)
+        Label1.Text = DictionaryArray(CurrentQuestion.Answer1)
+        Label2.Text = DictionaryArray(CurrentQuestion.Answer2)
+        Label3.Text = DictionaryArray(CurrentQuestion.Answer3)
+        Label4.Text = DictionaryArray(CurrentQuestion.Answer4)
+        Label5.Text = DictionaryArray(CurrentQuestion.Answer5)
         ToolStripStatusLabel2.Text = "Which treatment correlates to this drug?"
 
         Dim QuestionArray(4) As Integer
@@ -1867,36 +1867,36 @@ Public Class Form1
         QuestionArray(2) = 2
         QuestionArray(3) = 3
         QuestionArray(4) = 4
-        Simulcast.Result = RandomWord()
+        CurrentQuestion.Result = RandomWord()
 
 
-        If QuestionArray(0) = Simulcast.Result Then
+        If QuestionArray(0) = CurrentQuestion.Result Then
 
-            Label6.Text = WordArray(Simulcast.Answer1)
-
-        End If
-
-        If QuestionArray(1) = Simulcast.Result Then
-
-            Label6.Text = WordArray(Simulcast.Answer2)
+            Label6.Text = WordArray(CurrentQuestion.Answer1)
 
         End If
 
-        If QuestionArray(2) = Simulcast.Result Then
+        If QuestionArray(1) = CurrentQuestion.Result Then
 
-            Label6.Text = WordArray(Simulcast.Answer3)
-
-        End If
-
-        If QuestionArray(3) = Simulcast.Result Then
-
-            Label6.Text = WordArray(Simulcast.Answer4)
+            Label6.Text = WordArray(CurrentQuestion.Answer2)
 
         End If
 
-        If QuestionArray(4) = Simulcast.Result Then
+        If QuestionArray(2) = CurrentQuestion.Result Then
 
-            Label6.Text = WordArray(Simulcast.Answer5)
+            Label6.Text = WordArray(CurrentQuestion.Answer3)
+
+        End If
+
+        If QuestionArray(3) = CurrentQuestion.Result Then
+
+            Label6.Text = WordArray(CurrentQuestion.Answer4)
+
+        End If
+
+        If QuestionArray(4) = CurrentQuestion.Result Then
+
+            Label6.Text = WordArray(CurrentQuestion.Answer5)
 
         End If
 
@@ -2358,18 +2358,18 @@ Public Class Form1
         DictionaryArray(216) = "week"
         DictionaryArray(217) = "year"
 
-        Simulcast.Answer1 = RandomAbbreviationsMeaning()
-        Simulcast.Answer2 = RandomAbbreviationsMeaning()
-        Simulcast.Answer3 = RandomAbbreviationsMeaning()
-        Simulcast.Answer4 = RandomAbbreviationsMeaning()
-        Simulcast.Answer5 = RandomAbbreviationsMeaning()
-        Simulcast.Language = Abbreviations
+        CurrentQuestion.Answer1 = RandomAbbreviationsMeaning()
+        CurrentQuestion.Answer2 = RandomAbbreviationsMeaning()
+        CurrentQuestion.Answer3 = RandomAbbreviationsMeaning()
+        CurrentQuestion.Answer4 = RandomAbbreviationsMeaning()
+        CurrentQuestion.Answer5 = RandomAbbreviationsMeaning()
+        CurrentQuestion.Language = Abbreviations
 
-        Label1.Text = DictionaryArray(Simulcast.Answer1)
-        Label2.Text = DictionaryArray(Simulcast.Answer2)
-        Label3.Text = DictionaryArray(Simulcast.Answer3)
-        Label4.Text = DictionaryArray(Simulcast.Answer4)
-        Label5.Text = DictionaryArray(Simulcast.Answer5)
+        Label1.Text = DictionaryArray(CurrentQuestion.Answer1)
+        Label2.Text = DictionaryArray(CurrentQuestion.Answer2)
+        Label3.Text = DictionaryArray(CurrentQuestion.Answer3)
+        Label4.Text = DictionaryArray(CurrentQuestion.Answer4)
+        Label5.Text = DictionaryArray(CurrentQuestion.Answer5)
         ToolStripStatusLabel2.Text = "Which definition correlates to this abbreviation?"
 
         Dim QuestionArray(4) As Integer
@@ -2378,35 +2378,35 @@ Public Class Form1
         QuestionArray(2) = 2
         QuestionArray(3) = 3
         QuestionArray(4) = 4
-        Simulcast.Result = RandomWord()
+        CurrentQuestion.Result = RandomWord()
 
-        If QuestionArray(0) = Simulcast.Result Then
+        If QuestionArray(0) = CurrentQuestion.Result Then
 
-            Label6.Text = WordArray(Simulcast.Answer1)
-
-        End If
-
-        If QuestionArray(1) = Simulcast.Result Then
-
-            Label6.Text = WordArray(Simulcast.Answer2)
+            Label6.Text = WordArray(CurrentQuestion.Answer1)
 
         End If
 
-        If QuestionArray(2) = Simulcast.Result Then
+        If QuestionArray(1) = CurrentQuestion.Result Then
 
-            Label6.Text = WordArray(Simulcast.Answer3)
-
-        End If
-
-        If QuestionArray(3) = Simulcast.Result Then
-
-            Label6.Text = WordArray(Simulcast.Answer4)
+            Label6.Text = WordArray(CurrentQuestion.Answer2)
 
         End If
 
-        If QuestionArray(4) = Simulcast.Result Then
+        If QuestionArray(2) = CurrentQuestion.Result Then
 
-            Label6.Text = WordArray(Simulcast.Answer5)
+            Label6.Text = WordArray(CurrentQuestion.Answer3)
+
+        End If
+
+        If QuestionArray(3) = CurrentQuestion.Result Then
+
+            Label6.Text = WordArray(CurrentQuestion.Answer4)
+
+        End If
+
+        If QuestionArray(4) = CurrentQuestion.Result Then
+
+            Label6.Text = WordArray(CurrentQuestion.Answer5)
 
         End If
 
@@ -2542,20 +2542,20 @@ Public Class Form1
         DictionaryArray(54) = "an antihyperlipidemic (HMG-CoA inhibitor)"
 
 
-        Simulcast.Answer1 = RandomStemsMeaning()
-        Simulcast.Answer2 = RandomStemsMeaning()
-        Simulcast.Answer3 = RandomStemsMeaning()
-        Simulcast.Answer4 = RandomStemsMeaning()
-        Simulcast.Answer5 = RandomStemsMeaning()
+        CurrentQuestion.Answer1 = RandomStemsMeaning()
+        CurrentQuestion.Answer2 = RandomStemsMeaning()
+        CurrentQuestion.Answer3 = RandomStemsMeaning()
+        CurrentQuestion.Answer4 = RandomStemsMeaning()
+        CurrentQuestion.Answer5 = RandomStemsMeaning()
         ' Stems is 6, the last mode code. Every dispatch block ends with a test for it, and that
         ' test must stay in step if a mode is added.
-        Simulcast.Language = Stems
+        CurrentQuestion.Language = Stems
 
-        Label1.Text = DictionaryArray(Simulcast.Answer1)
-        Label2.Text = DictionaryArray(Simulcast.Answer2)
-        Label3.Text = DictionaryArray(Simulcast.Answer3)
-        Label4.Text = DictionaryArray(Simulcast.Answer4)
-        Label5.Text = DictionaryArray(Simulcast.Answer5)
+        Label1.Text = DictionaryArray(CurrentQuestion.Answer1)
+        Label2.Text = DictionaryArray(CurrentQuestion.Answer2)
+        Label3.Text = DictionaryArray(CurrentQuestion.Answer3)
+        Label4.Text = DictionaryArray(CurrentQuestion.Answer4)
+        Label5.Text = DictionaryArray(CurrentQuestion.Answer5)
         ToolStripStatusLabel2.Text = "What does the above stem mean?"
 
         Dim QuestionArray(4) As Integer
@@ -2564,36 +2564,36 @@ Public Class Form1
         QuestionArray(2) = 2
         QuestionArray(3) = 3
         QuestionArray(4) = 4
-        Simulcast.Result = RandomWord()
+        CurrentQuestion.Result = RandomWord()
 
 
-        If QuestionArray(0) = Simulcast.Result Then
+        If QuestionArray(0) = CurrentQuestion.Result Then
 
-            Label6.Text = WordArray(Simulcast.Answer1)
-
-        End If
-
-        If QuestionArray(1) = Simulcast.Result Then
-
-            Label6.Text = WordArray(Simulcast.Answer2)
+            Label6.Text = WordArray(CurrentQuestion.Answer1)
 
         End If
 
-        If QuestionArray(2) = Simulcast.Result Then
+        If QuestionArray(1) = CurrentQuestion.Result Then
 
-            Label6.Text = WordArray(Simulcast.Answer3)
-
-        End If
-
-        If QuestionArray(3) = Simulcast.Result Then
-
-            Label6.Text = WordArray(Simulcast.Answer4)
+            Label6.Text = WordArray(CurrentQuestion.Answer2)
 
         End If
 
-        If QuestionArray(4) = Simulcast.Result Then
+        If QuestionArray(2) = CurrentQuestion.Result Then
 
-            Label6.Text = WordArray(Simulcast.Answer5)
+            Label6.Text = WordArray(CurrentQuestion.Answer3)
+
+        End If
+
+        If QuestionArray(3) = CurrentQuestion.Result Then
+
+            Label6.Text = WordArray(CurrentQuestion.Answer4)
+
+        End If
+
+        If QuestionArray(4) = CurrentQuestion.Result Then
+
+            Label6.Text = WordArray(CurrentQuestion.Answer5)
 
         End If
 
@@ -2691,8 +2691,8 @@ Public Class Form1
     ''' </summary>
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load, NotifyIcon1.DoubleClick
 
-        ' This must run before any answer button is clicked. It sets Simulcast.Result and
-        ' Simulcast.Language, which every click handler and menu item reads. With a still 0, it
+        ' This must run before any answer button is clicked. It sets CurrentQuestion.Result and
+        ' CurrentQuestion.Language, which every click handler and menu item reads. With a still 0, it
         ' also replaces the designer's placeholder status text with "0% = 0 of 0".
         RePromptBrand()
 
@@ -2708,7 +2708,7 @@ Public Class Form1
         QuestionArray(4) = 4
 
 
-        If QuestionArray(0) = Simulcast.Result Then
+        If QuestionArray(0) = CurrentQuestion.Result Then
 
             ToolStripStatusLabel2.Text = "Correct! Please try another one."
 
@@ -2731,37 +2731,37 @@ Public Class Form1
                 ' RePrompt leaves Language at the value that selected it. After RePromptBrand,
                 ' Language is still Brand, so none of the later tests fire for the same click. A
                 ' RePrompt that set a different Language would draw a second question at once.
-                If Simulcast.Language = Brand Then
+                If CurrentQuestion.Language = Brand Then
 
                     RePromptBrand()
 
                 End If
 
-                If Simulcast.Language = Generic Then
+                If CurrentQuestion.Language = Generic Then
 
                     RePromptGeneric()
 
                 End If
 
-                If Simulcast.Language = DrugClass Then
+                If CurrentQuestion.Language = DrugClass Then
 
                     RePromptDrugClass()
 
                 End If
 
-                If Simulcast.Language = Treatment Then
+                If CurrentQuestion.Language = Treatment Then
 
                     RePromptTreatment()
 
                 End If
 
-                If Simulcast.Language = Abbreviations Then
+                If CurrentQuestion.Language = Abbreviations Then
 
                     RePromptAbbreviations()
 
                 End If
 
-                If Simulcast.Language = Stems Then
+                If CurrentQuestion.Language = Stems Then
 
                     RePromptStems()
                 End If
@@ -2796,7 +2796,7 @@ Public Class Form1
 
         ' Button2 is correct only when Result is 1, meaning the question came from Answer2, whose
         ' text is in Label2.
-        If QuestionArray(1) = Simulcast.Result Then
+        If QuestionArray(1) = CurrentQuestion.Result Then
 
             ToolStripStatusLabel2.Text = "Correct! Please try another one."
             If MsgBox(Label6.Text & " = " & Label2.Text, , "Correct!") = MsgBoxResult.Ok Then
@@ -2808,37 +2808,37 @@ Public Class Form1
                 c = c + 1
                 ToolStripStatusLabel1.Text = p() & "% = " & c & " of " & a
 
-                If Simulcast.Language = Brand Then
+                If CurrentQuestion.Language = Brand Then
 
                     RePromptBrand()
 
                 End If
 
-                If Simulcast.Language = Generic Then
+                If CurrentQuestion.Language = Generic Then
 
                     RePromptGeneric()
 
                 End If
 
-                If Simulcast.Language = DrugClass Then
+                If CurrentQuestion.Language = DrugClass Then
 
                     RePromptDrugClass()
 
                 End If
 
-                If Simulcast.Language = Treatment Then
+                If CurrentQuestion.Language = Treatment Then
 
                     RePromptTreatment()
 
                 End If
 
-                If Simulcast.Language = Abbreviations Then
+                If CurrentQuestion.Language = Abbreviations Then
 
                     RePromptAbbreviations()
 
                 End If
 
-                If Simulcast.Language = Stems Then
+                If CurrentQuestion.Language = Stems Then
 
                     RePromptStems()
                 End If
@@ -2865,7 +2865,7 @@ Public Class Form1
 
 
         ' Button3 is correct only when Result is 2, matching Answer3 and Label3.
-        If QuestionArray(2) = Simulcast.Result Then
+        If QuestionArray(2) = CurrentQuestion.Result Then
 
             ToolStripStatusLabel2.Text = "Correct! Please try another one."
             If MsgBox(Label6.Text & " = " & Label3.Text, , "Correct!") = MsgBoxResult.Ok Then
@@ -2877,37 +2877,37 @@ Public Class Form1
                 c = c + 1
                 ToolStripStatusLabel1.Text = p() & "% = " & c & " of " & a
 
-                If Simulcast.Language = Brand Then
+                If CurrentQuestion.Language = Brand Then
 
                     RePromptBrand()
 
                 End If
 
-                If Simulcast.Language = Generic Then
+                If CurrentQuestion.Language = Generic Then
 
                     RePromptGeneric()
 
                 End If
 
-                If Simulcast.Language = DrugClass Then
+                If CurrentQuestion.Language = DrugClass Then
 
                     RePromptDrugClass()
 
                 End If
 
-                If Simulcast.Language = Treatment Then
+                If CurrentQuestion.Language = Treatment Then
 
                     RePromptTreatment()
 
                 End If
 
-                If Simulcast.Language = Abbreviations Then
+                If CurrentQuestion.Language = Abbreviations Then
 
                     RePromptAbbreviations()
 
                 End If
 
-                If Simulcast.Language = Stems Then
+                If CurrentQuestion.Language = Stems Then
 
                     RePromptStems()
                 End If
@@ -2932,7 +2932,7 @@ Public Class Form1
 
 
         ' Button4 is correct only when Result is 3, matching Answer4 and Label4.
-        If QuestionArray(3) = Simulcast.Result Then
+        If QuestionArray(3) = CurrentQuestion.Result Then
 
             ToolStripStatusLabel2.Text = "Correct! Please try another one."
             If MsgBox(Label6.Text & " = " & Label4.Text, , "Correct!") = MsgBoxResult.Ok Then
@@ -2945,37 +2945,37 @@ Public Class Form1
 
                 ' The redraw runs only inside the Ok branch. A wrong click never draws a new
                 ' question.
-                If Simulcast.Language = Brand Then
+                If CurrentQuestion.Language = Brand Then
 
                     RePromptBrand()
 
                 End If
 
-                If Simulcast.Language = Generic Then
+                If CurrentQuestion.Language = Generic Then
 
                     RePromptGeneric()
 
                 End If
 
-                If Simulcast.Language = DrugClass Then
+                If CurrentQuestion.Language = DrugClass Then
 
                     RePromptDrugClass()
 
                 End If
 
-                If Simulcast.Language = Treatment Then
+                If CurrentQuestion.Language = Treatment Then
 
                     RePromptTreatment()
 
                 End If
 
-                If Simulcast.Language = Abbreviations Then
+                If CurrentQuestion.Language = Abbreviations Then
 
                     RePromptAbbreviations()
 
                 End If
 
-                If Simulcast.Language = Stems Then
+                If CurrentQuestion.Language = Stems Then
 
                     RePromptStems()
                 End If
@@ -3003,7 +3003,7 @@ Public Class Form1
 
         ' Button5 is correct only when Result is 4, the highest value RandomWord returns, matching
         ' Answer5 and Label5.
-        If QuestionArray(4) = Simulcast.Result Then
+        If QuestionArray(4) = CurrentQuestion.Result Then
 
             ToolStripStatusLabel2.Text = "Correct! Please try another one."
             If MsgBox(Label6.Text & " = " & Label5.Text, , "Correct!") = MsgBoxResult.Ok Then
@@ -3016,37 +3016,37 @@ Public Class Form1
                 ToolStripStatusLabel1.Text = p() & "% = " & c & " of " & a
 
 
-                If Simulcast.Language = Brand Then
+                If CurrentQuestion.Language = Brand Then
 
                     RePromptBrand()
 
                 End If
 
-                If Simulcast.Language = Generic Then
+                If CurrentQuestion.Language = Generic Then
 
                     RePromptGeneric()
 
                 End If
 
-                If Simulcast.Language = DrugClass Then
+                If CurrentQuestion.Language = DrugClass Then
 
                     RePromptDrugClass()
 
                 End If
 
-                If Simulcast.Language = Treatment Then
+                If CurrentQuestion.Language = Treatment Then
 
                     RePromptTreatment()
 
                 End If
 
-                If Simulcast.Language = Abbreviations Then
+                If CurrentQuestion.Language = Abbreviations Then
 
                     RePromptAbbreviations()
 
                 End If
 
-                If Simulcast.Language = Stems Then
+                If CurrentQuestion.Language = Stems Then
 
                     RePromptStems()
                 End If
@@ -3070,37 +3070,37 @@ Public Class Form1
 
 
 
-        If Simulcast.Language = Brand Then
+        If CurrentQuestion.Language = Brand Then
 
             RePromptBrand()
 
         End If
 
-        If Simulcast.Language = Generic Then
+        If CurrentQuestion.Language = Generic Then
 
             RePromptGeneric()
 
         End If
 
-        If Simulcast.Language = DrugClass Then
+        If CurrentQuestion.Language = DrugClass Then
 
             RePromptDrugClass()
 
         End If
 
-        If Simulcast.Language = Treatment Then
+        If CurrentQuestion.Language = Treatment Then
 
             RePromptTreatment()
 
         End If
 
-        If Simulcast.Language = Abbreviations Then
+        If CurrentQuestion.Language = Abbreviations Then
 
             RePromptAbbreviations()
 
         End If
 
-        If Simulcast.Language = Stems Then
+        If CurrentQuestion.Language = Stems Then
 
             RePromptStems()
         End If
@@ -3125,37 +3125,37 @@ Public Class Form1
         c = 0
 
 
-        If Simulcast.Language = Brand Then
+        If CurrentQuestion.Language = Brand Then
 
             RePromptBrand()
 
         End If
 
-        If Simulcast.Language = Generic Then
+        If CurrentQuestion.Language = Generic Then
 
             RePromptGeneric()
 
         End If
 
-        If Simulcast.Language = DrugClass Then
+        If CurrentQuestion.Language = DrugClass Then
 
             RePromptDrugClass()
 
         End If
 
-        If Simulcast.Language = Treatment Then
+        If CurrentQuestion.Language = Treatment Then
 
             RePromptTreatment()
 
         End If
 
-        If Simulcast.Language = Abbreviations Then
+        If CurrentQuestion.Language = Abbreviations Then
 
             RePromptAbbreviations()
 
         End If
 
-        If Simulcast.Language = Stems Then
+        If CurrentQuestion.Language = Stems Then
 
             RePromptStems()
         End If

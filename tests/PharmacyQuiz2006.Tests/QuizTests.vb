@@ -20,7 +20,7 @@ Public Class QuizTests
     End Function
 
     Private Shared Function Current(ByVal quiz As Form1) As Relay
-        Return GetType(Form1).GetField("Simulcast", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(quiz)
+        Return GetType(Form1).GetField("CurrentQuestion", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(quiz)
     End Function
 
     Private Shared Function Choices(ByVal quiz As Form1) As Label()
