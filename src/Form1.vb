@@ -1,7 +1,7 @@
 Public Class Form1
     ''' <summary>
     ''' Holds the current question: five drawn indexes (Answer1 to Answer5), which of them is the
-    ''' question (Result), and the mode (Language). Each RePrompt overwrites all of it before the
+    ''' question (Result), and the mode (Mode). Each RePrompt overwrites all of it before the
     ''' user can answer.
     ''' </summary>
     Dim CurrentQuestion As New Relay
@@ -18,7 +18,7 @@ Public Class Form1
     Dim c As Integer = 0
 
     ''' <summary>
-    ''' Mode codes compared against CurrentQuestion.Language. They only need to be distinct: Brand 1,
+    ''' Mode codes compared against CurrentQuestion.Mode. They only need to be distinct: Brand 1,
     ''' Generic 2, DrugClass 3, Treatment 4, Abbreviations 5, Stems 6. They are plain fields rather
     ''' than constants, so assigning one of them would break the dispatch in every handler.
     ''' </summary>
@@ -444,10 +444,10 @@ Public Class Form1
         CurrentQuestion.Answer3 = RandomBrandMeaning()
         CurrentQuestion.Answer4 = RandomBrandMeaning()
         CurrentQuestion.Answer5 = RandomBrandMeaning()
-        ' Language records which table pair is active. Every later answer click, Skip and New
+        ' Mode records which table pair is active. Every later answer click, Skip and New
         ' reads it to draw the next question in the same mode. It must be set here, after the
         ' draws, so the handlers dispatch back to this method.
-        CurrentQuestion.Language = Brand
+        CurrentQuestion.Mode = Brand
 
         Label1.Text = DictionaryArray(CurrentQuestion.Answer1)
         Label2.Text = DictionaryArray(CurrentQuestion.Answer2)
@@ -927,7 +927,7 @@ Public Class Form1
         CurrentQuestion.Answer3 = RandomGenericMeaning()
         CurrentQuestion.Answer4 = RandomGenericMeaning()
         CurrentQuestion.Answer5 = RandomGenericMeaning()
-        CurrentQuestion.Language = Generic
+        CurrentQuestion.Mode = Generic
 
         Label1.Text = DictionaryArray(CurrentQuestion.Answer1)
         Label2.Text = DictionaryArray(CurrentQuestion.Answer2)
@@ -1391,9 +1391,9 @@ Public Class Form1
         CurrentQuestion.Answer3 = RandomDrugClassMeaning()
         CurrentQuestion.Answer4 = RandomDrugClassMeaning()
         CurrentQuestion.Answer5 = RandomDrugClassMeaning()
-        ' Language must be DrugClass, so the answer handlers, Skip and New redraw from these class
+        ' Mode must be DrugClass, so the answer handlers, Skip and New redraw from these class
         ' tables.
-        CurrentQuestion.Language = DrugClass
+        CurrentQuestion.Mode = DrugClass
 
         Label1.Text = DictionaryArray(CurrentQuestion.Answer1)
         Label2.Text = DictionaryArray(CurrentQuestion.Answer2)
@@ -1852,7 +1852,7 @@ Public Class Form1
         CurrentQuestion.Answer3 = RandomTreatmentMeaning()
         CurrentQuestion.Answer4 = RandomTreatmentMeaning()
         CurrentQuestion.Answer5 = RandomTreatmentMeaning()
-        CurrentQuestion.Language = Treatment
+        CurrentQuestion.Mode = Treatment
 
         Label1.Text = DictionaryArray(CurrentQuestion.Answer1)
         Label2.Text = DictionaryArray(CurrentQuestion.Answer2)
@@ -2363,7 +2363,7 @@ Public Class Form1
         CurrentQuestion.Answer3 = RandomAbbreviationsMeaning()
         CurrentQuestion.Answer4 = RandomAbbreviationsMeaning()
         CurrentQuestion.Answer5 = RandomAbbreviationsMeaning()
-        CurrentQuestion.Language = Abbreviations
+        CurrentQuestion.Mode = Abbreviations
 
         Label1.Text = DictionaryArray(CurrentQuestion.Answer1)
         Label2.Text = DictionaryArray(CurrentQuestion.Answer2)
@@ -2549,7 +2549,7 @@ Public Class Form1
         CurrentQuestion.Answer5 = RandomStemsMeaning()
         ' Stems is 6, the last mode code. Every dispatch block ends with a test for it, and that
         ' test must stay in step if a mode is added.
-        CurrentQuestion.Language = Stems
+        CurrentQuestion.Mode = Stems
 
         Label1.Text = DictionaryArray(CurrentQuestion.Answer1)
         Label2.Text = DictionaryArray(CurrentQuestion.Answer2)
@@ -2686,13 +2686,13 @@ Public Class Form1
     End Function
     ''' <summary>
     ''' Runs at startup and also when the tray icon is double-clicked. Each run draws a new brand
-    ''' question and sets Language to Brand, but leaves a and c untouched. A double-click during
+    ''' question and sets Mode to Brand, but leaves a and c untouched. A double-click during
     ''' another mode therefore switches to brands while keeping the old score.
     ''' </summary>
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load, NotifyIcon1.DoubleClick
 
         ' This must run before any answer button is clicked. It sets CurrentQuestion.Result and
-        ' CurrentQuestion.Language, which every click handler and menu item reads. With a still 0, it
+        ' CurrentQuestion.Mode, which every click handler and menu item reads. With a still 0, it
         ' also replaces the designer's placeholder status text with "0% = 0 of 0".
         RePromptBrand()
 
@@ -2728,40 +2728,40 @@ Public Class Form1
                 ToolStripStatusLabel1.Text = p() & "% = " & c & " of " & a
 
                 ' These tests run in sequence rather than as ElseIf. That works only because each
-                ' RePrompt leaves Language at the value that selected it. After RePromptBrand,
-                ' Language is still Brand, so none of the later tests fire for the same click. A
-                ' RePrompt that set a different Language would draw a second question at once.
-                If CurrentQuestion.Language = Brand Then
+                ' RePrompt leaves Mode at the value that selected it. After RePromptBrand,
+                ' Mode is still Brand, so none of the later tests fire for the same click. A
+                ' RePrompt that set a different Mode would draw a second question at once.
+                If CurrentQuestion.Mode = Brand Then
 
                     RePromptBrand()
 
                 End If
 
-                If CurrentQuestion.Language = Generic Then
+                If CurrentQuestion.Mode = Generic Then
 
                     RePromptGeneric()
 
                 End If
 
-                If CurrentQuestion.Language = DrugClass Then
+                If CurrentQuestion.Mode = DrugClass Then
 
                     RePromptDrugClass()
 
                 End If
 
-                If CurrentQuestion.Language = Treatment Then
+                If CurrentQuestion.Mode = Treatment Then
 
                     RePromptTreatment()
 
                 End If
 
-                If CurrentQuestion.Language = Abbreviations Then
+                If CurrentQuestion.Mode = Abbreviations Then
 
                     RePromptAbbreviations()
 
                 End If
 
-                If CurrentQuestion.Language = Stems Then
+                If CurrentQuestion.Mode = Stems Then
 
                     RePromptStems()
                 End If
@@ -2808,37 +2808,37 @@ Public Class Form1
                 c = c + 1
                 ToolStripStatusLabel1.Text = p() & "% = " & c & " of " & a
 
-                If CurrentQuestion.Language = Brand Then
+                If CurrentQuestion.Mode = Brand Then
 
                     RePromptBrand()
 
                 End If
 
-                If CurrentQuestion.Language = Generic Then
+                If CurrentQuestion.Mode = Generic Then
 
                     RePromptGeneric()
 
                 End If
 
-                If CurrentQuestion.Language = DrugClass Then
+                If CurrentQuestion.Mode = DrugClass Then
 
                     RePromptDrugClass()
 
                 End If
 
-                If CurrentQuestion.Language = Treatment Then
+                If CurrentQuestion.Mode = Treatment Then
 
                     RePromptTreatment()
 
                 End If
 
-                If CurrentQuestion.Language = Abbreviations Then
+                If CurrentQuestion.Mode = Abbreviations Then
 
                     RePromptAbbreviations()
 
                 End If
 
-                If CurrentQuestion.Language = Stems Then
+                If CurrentQuestion.Mode = Stems Then
 
                     RePromptStems()
                 End If
@@ -2877,37 +2877,37 @@ Public Class Form1
                 c = c + 1
                 ToolStripStatusLabel1.Text = p() & "% = " & c & " of " & a
 
-                If CurrentQuestion.Language = Brand Then
+                If CurrentQuestion.Mode = Brand Then
 
                     RePromptBrand()
 
                 End If
 
-                If CurrentQuestion.Language = Generic Then
+                If CurrentQuestion.Mode = Generic Then
 
                     RePromptGeneric()
 
                 End If
 
-                If CurrentQuestion.Language = DrugClass Then
+                If CurrentQuestion.Mode = DrugClass Then
 
                     RePromptDrugClass()
 
                 End If
 
-                If CurrentQuestion.Language = Treatment Then
+                If CurrentQuestion.Mode = Treatment Then
 
                     RePromptTreatment()
 
                 End If
 
-                If CurrentQuestion.Language = Abbreviations Then
+                If CurrentQuestion.Mode = Abbreviations Then
 
                     RePromptAbbreviations()
 
                 End If
 
-                If CurrentQuestion.Language = Stems Then
+                If CurrentQuestion.Mode = Stems Then
 
                     RePromptStems()
                 End If
@@ -2945,37 +2945,37 @@ Public Class Form1
 
                 ' The redraw runs only inside the Ok branch. A wrong click never draws a new
                 ' question.
-                If CurrentQuestion.Language = Brand Then
+                If CurrentQuestion.Mode = Brand Then
 
                     RePromptBrand()
 
                 End If
 
-                If CurrentQuestion.Language = Generic Then
+                If CurrentQuestion.Mode = Generic Then
 
                     RePromptGeneric()
 
                 End If
 
-                If CurrentQuestion.Language = DrugClass Then
+                If CurrentQuestion.Mode = DrugClass Then
 
                     RePromptDrugClass()
 
                 End If
 
-                If CurrentQuestion.Language = Treatment Then
+                If CurrentQuestion.Mode = Treatment Then
 
                     RePromptTreatment()
 
                 End If
 
-                If CurrentQuestion.Language = Abbreviations Then
+                If CurrentQuestion.Mode = Abbreviations Then
 
                     RePromptAbbreviations()
 
                 End If
 
-                If CurrentQuestion.Language = Stems Then
+                If CurrentQuestion.Mode = Stems Then
 
                     RePromptStems()
                 End If
@@ -3016,37 +3016,37 @@ Public Class Form1
                 ToolStripStatusLabel1.Text = p() & "% = " & c & " of " & a
 
 
-                If CurrentQuestion.Language = Brand Then
+                If CurrentQuestion.Mode = Brand Then
 
                     RePromptBrand()
 
                 End If
 
-                If CurrentQuestion.Language = Generic Then
+                If CurrentQuestion.Mode = Generic Then
 
                     RePromptGeneric()
 
                 End If
 
-                If CurrentQuestion.Language = DrugClass Then
+                If CurrentQuestion.Mode = DrugClass Then
 
                     RePromptDrugClass()
 
                 End If
 
-                If CurrentQuestion.Language = Treatment Then
+                If CurrentQuestion.Mode = Treatment Then
 
                     RePromptTreatment()
 
                 End If
 
-                If CurrentQuestion.Language = Abbreviations Then
+                If CurrentQuestion.Mode = Abbreviations Then
 
                     RePromptAbbreviations()
 
                 End If
 
-                If CurrentQuestion.Language = Stems Then
+                If CurrentQuestion.Mode = Stems Then
 
                     RePromptStems()
                 End If
@@ -3070,37 +3070,37 @@ Public Class Form1
 
 
 
-        If CurrentQuestion.Language = Brand Then
+        If CurrentQuestion.Mode = Brand Then
 
             RePromptBrand()
 
         End If
 
-        If CurrentQuestion.Language = Generic Then
+        If CurrentQuestion.Mode = Generic Then
 
             RePromptGeneric()
 
         End If
 
-        If CurrentQuestion.Language = DrugClass Then
+        If CurrentQuestion.Mode = DrugClass Then
 
             RePromptDrugClass()
 
         End If
 
-        If CurrentQuestion.Language = Treatment Then
+        If CurrentQuestion.Mode = Treatment Then
 
             RePromptTreatment()
 
         End If
 
-        If CurrentQuestion.Language = Abbreviations Then
+        If CurrentQuestion.Mode = Abbreviations Then
 
             RePromptAbbreviations()
 
         End If
 
-        If CurrentQuestion.Language = Stems Then
+        If CurrentQuestion.Mode = Stems Then
 
             RePromptStems()
         End If
@@ -3125,37 +3125,37 @@ Public Class Form1
         c = 0
 
 
-        If CurrentQuestion.Language = Brand Then
+        If CurrentQuestion.Mode = Brand Then
 
             RePromptBrand()
 
         End If
 
-        If CurrentQuestion.Language = Generic Then
+        If CurrentQuestion.Mode = Generic Then
 
             RePromptGeneric()
 
         End If
 
-        If CurrentQuestion.Language = DrugClass Then
+        If CurrentQuestion.Mode = DrugClass Then
 
             RePromptDrugClass()
 
         End If
 
-        If CurrentQuestion.Language = Treatment Then
+        If CurrentQuestion.Mode = Treatment Then
 
             RePromptTreatment()
 
         End If
 
-        If CurrentQuestion.Language = Abbreviations Then
+        If CurrentQuestion.Mode = Abbreviations Then
 
             RePromptAbbreviations()
 
         End If
 
-        If CurrentQuestion.Language = Stems Then
+        If CurrentQuestion.Mode = Stems Then
 
             RePromptStems()
         End If
@@ -3187,7 +3187,7 @@ Public Class Form1
     ''' </summary>
     Private Sub ByBrandsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ByBrandsToolStripMenuItem.Click
 
-        ' This also sets Language to Brand. Later Skip, New and answer clicks stay in brand mode
+        ' This also sets Mode to Brand. Later Skip, New and answer clicks stay in brand mode
         ' until another mode is chosen.
         RePromptBrand()
         ToolStripStatusLabel1.Text = "0% = 0 of 0"
@@ -3197,7 +3197,7 @@ Public Class Form1
 
     Private Sub ByDrugClassToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ByDrugClassToolStripMenuItem.Click
 
-        ' Sets Language to DrugClass. The status reset below is needed for the same reason as in
+        ' Sets Mode to DrugClass. The status reset below is needed for the same reason as in
         ' the brand switch.
         RePromptDrugClass()
         ToolStripStatusLabel1.Text = "0% = 0 of 0"
@@ -3207,7 +3207,7 @@ Public Class Form1
 
     Private Sub ByTreatmentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ByTreatmentToolStripMenuItem.Click
 
-        ' Sets Language to Treatment. The score restarts through the assignments below, not
+        ' Sets Mode to Treatment. The score restarts through the assignments below, not
         ' through RePromptTreatment.
         RePromptTreatment()
         ToolStripStatusLabel1.Text = "0% = 0 of 0"
@@ -3217,7 +3217,7 @@ Public Class Form1
 
     Private Sub AbbreviationsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AbbreviationsToolStripMenuItem.Click
 
-        ' Sets Language to Abbreviations. RePromptAbbreviations writes the zero status only if a
+        ' Sets Mode to Abbreviations. RePromptAbbreviations writes the zero status only if a
         ' was already 0, so the line below covers the other case.
         RePromptAbbreviations()
         ToolStripStatusLabel1.Text = "0% = 0 of 0"
@@ -3226,7 +3226,7 @@ Public Class Form1
     End Sub
     Private Sub DrugStemsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DrugStemsToolStripMenuItem.Click
 
-        ' Sets Language to Stems. The counters are cleared after the redraw, so the first answer
+        ' Sets Mode to Stems. The counters are cleared after the redraw, so the first answer
         ' in this mode scores as "100% = 1 of 1" or "0% = 0 of 1".
         RePromptStems()
         ToolStripStatusLabel1.Text = "0% = 0 of 0"

@@ -135,13 +135,13 @@ Public Class QuizTests
     <InlineData("ByTreatmentToolStripMenuItem", 4, "Which treatment correlates to this drug?", True, False)> _
     <InlineData("AbbreviationsToolStripMenuItem", 5, "Which definition correlates to this abbreviation?", False, False)> _
     <InlineData("DrugStemsToolStripMenuItem", 6, "What does the above stem mean?", False, False)> _
-    Public Sub EachQuizAsksFromItsOwnTableWithAFreshScore(ByVal item As String, ByVal language As Integer, ByVal prompt As String, ByVal brandQuestion As Boolean, ByVal brandChoices As Boolean)
+    Public Sub EachQuizAsksFromItsOwnTableWithAFreshScore(ByVal item As String, ByVal mode As Integer, ByVal prompt As String, ByVal brandQuestion As Boolean, ByVal brandChoices As Boolean)
         Using quiz As Form1 = Start()
             Answer(quiz, False)
             CType(GetType(Form1).GetProperty(item, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(quiz, Nothing), ToolStripMenuItem).PerformClick()
             Assert.Equal("0% = 0 of 0", quiz.ToolStripStatusLabel1.Text)
             Assert.Equal(prompt, quiz.ToolStripStatusLabel2.Text)
-            Assert.Equal(language, Current(quiz).Language)
+            Assert.Equal(mode, Current(quiz).Mode)
             Assert.Equal(brandQuestion, BrandMark.IsMatch(quiz.Label6.Text))
             For Each choice As Label In Choices(quiz)
                 Assert.Equal(brandChoices, BrandMark.IsMatch(choice.Text))
@@ -169,7 +169,7 @@ Public Class QuizTests
             quiz.ByScientificNamesToolStripMenuItem.PerformClick()
             Answer(quiz, False)
             GetType(NotifyIcon).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(quiz.NotifyIcon1, New Object() {EventArgs.Empty})
-            Assert.Equal(1, Current(quiz).Language)
+            Assert.Equal(1, Current(quiz).Mode)
             Assert.Equal(BrandPrompt, quiz.ToolStripStatusLabel2.Text)
             Assert.Matches(BrandMark, quiz.Label6.Text)
             Assert.Equal("0% = 0 of 1", quiz.ToolStripStatusLabel1.Text)
